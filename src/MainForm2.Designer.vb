@@ -5,6 +5,40 @@ Partial Public NotInheritable Class MainForm2
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.bufferedLinkLabel1 = New CommandButton()
+        Me.bufferedLinkLabel2 = New CommandButton()
+        Me.SuspendLayout()
+        '
+        'bufferedLinkLabel1
+        '
+        Me.bufferedLinkLabel1.AutoSize = True
+        Me.bufferedLinkLabel1.Location = New System.Drawing.Point(24, 24)
+        Me.bufferedLinkLabel1.Name = "bufferedLinkLabel1"
+        Me.bufferedLinkLabel1.Text = "Menu"
+        '
+        'bufferedLinkLabel2
+        '
+        Me.bufferedLinkLabel2.AutoSize = True
+        Me.bufferedLinkLabel2.Location = New System.Drawing.Point(24, 56)
+        Me.bufferedLinkLabel2.Name = "bufferedLinkLabel2"
+        Me.bufferedLinkLabel2.Text = "Select mode"
+        '
+        'MainForm2
+        '
+        Me.ClientSize = New System.Drawing.Size(480, 320)
+        Me.Controls.Add(Me.bufferedLinkLabel1)
+        Me.Controls.Add(Me.bufferedLinkLabel2)
+        Me.Name = "MainForm2"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+        AddHandler Me.Load, AddressOf MainForm2_Load
+        AddHandler Me.bufferedLinkLabel1.LinkClicked, AddressOf bufferedLinkLabel1_LinkClicked
+        AddHandler Me.bufferedLinkLabel2.LinkClicked, AddressOf bufferedLinkLabel2_LinkClicked
+    End Sub
+
     Friend WithEvents closeCommand As System.Windows.Forms.Label
     Friend WithEvents minimizeCommand As System.Windows.Forms.Label
     Friend WithEvents linkLabel1 As System.Windows.Forms.LinkLabel

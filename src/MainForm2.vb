@@ -1,6 +1,33 @@
 Partial Public NotInheritable Class MainForm2
     Inherits System.Windows.Forms.Form
 
+    Private Sub MainForm2_Load(ByVal sender As Object, ByVal e As EventArgs)
+        My.Forms.SplashForm.IsAnimating = True
+        My.Forms.SplashForm.SetSplashProgress(5)
+        My.Forms.SplashForm.ShowDialog()
+    End Sub
+
+    Public Sub OnSplashShown()
+        My.Forms.SplashForm.SetSplashProgress(100)
+        My.Forms.SplashForm.StartAnimation()
+    End Sub
+
+    Public Sub OnSplashClosed()
+        My.Forms.SplashForm.Close()
+    End Sub
+
+    Private Sub bufferedLinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        Using dialog As New MenuForm
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub bufferedLinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        Using dialog As New ModeSelectForm
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
     Private Sub InitializeLoadingIcons()
         If LastLabel IsNot Nothing Then
             CallByName(LastLabel, StringTable.xy("lJLOZQ[s^FPJK"), CallType.Method)

@@ -10,7 +10,7 @@ Partial Public NotInheritable Class SplashForm
 
 #Region " Static Variables "
 
-    Dim Blender As AlphaBlender
+    Dim Blender As New AlphaBlender
 
 #End Region
 
@@ -23,7 +23,7 @@ Partial Public NotInheritable Class SplashForm
 
 #Region " Variables & Constants "
 
-    Dim FadeDirection As Integer
+    Dim FadeDirection As Integer = 1
     Dim FrameIndex As Integer
     Dim LoopCount As Integer
     Dim FadeLevel As Integer

@@ -5,6 +5,11 @@ Namespace Global.Obtabex
 Public NotInheritable Class Main
 
     <STAThread()>
+    Public Shared Sub Main(ByVal args() As String)
+        RunApplication(args)
+    End Sub
+
+    <STAThread()>
     <MethodImpl(MethodImplOptions.NoInlining Or MethodImplOptions.NoOptimization)>
     Public Shared Sub RunApplication(ByVal args() As String)
         Dim count As Integer = 0

@@ -1,0 +1,2 @@
+Public Class ColorScheme
+End Class

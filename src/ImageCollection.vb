@@ -1,0 +1,2 @@
+Public Class ImageCollection
+End Class

@@ -1,0 +1,2 @@
+Public Class RunState
+End Class
