@@ -44,16 +44,14 @@ Partial Public NotInheritable Class SplashForm
 
     Private Sub RenderFrame()
         Try
-            Dim frame As New Bitmap(ProgressBitmap.Width, ProgressBitmap.Height)
-            Dim g As Graphics = Graphics.FromImage(frame)
-            g.SmoothingMode = SmoothingMode.HighQuality
-            g.CompositingQuality = CompositingQuality.HighQuality
-            g.DrawImage(ProgressBitmap, 0, 0)
-            g.DrawImage(GlowBitmap, 0, 0)
-            If IsUpdateAvailable Then g.DrawImage(My.Resources.update, 24, 168)
-            Blender.SetBitmap(frame, CByte(FadeLevel), Me)
-            frame.Dispose()
-            g.Dispose()
+            Using frame As New Bitmap(ProgressBitmap.Width, ProgressBitmap.Height), g As Graphics = Graphics.FromImage(frame)
+                g.SmoothingMode = SmoothingMode.HighQuality
+                g.CompositingQuality = CompositingQuality.HighQuality
+                g.DrawImage(ProgressBitmap, 0, 0)
+                g.DrawImage(GlowBitmap, 0, 0)
+                If IsUpdateAvailable Then g.DrawImage(My.Resources.update, 24, 168)
+                Blender.SetBitmap(frame, CByte(FadeLevel), Me)
+            End Using
             GC.Collect()
         Catch ex As Exception
         End Try
