@@ -66,14 +66,14 @@ Partial NotInheritable Class MenuForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        AddHandler Me.Load, AddressOf formload
-        AddHandler Me.MouseDown, AddressOf Form1_MouseDown
-        AddHandler Me.CloseLabel.Click, AddressOf setextColoronmousemove
+        AddHandler Me.Load, AddressOf MenuForm_Load
+        AddHandler Me.MouseDown, AddressOf MenuForm_MouseDown
+        AddHandler Me.CloseLabel.Click, AddressOf CloseLabel_Click
         AddHandler Me.CloseLabel.MouseMove, AddressOf setTextColorOnMouseMove
         AddHandler Me.CloseLabel.MouseLeave, AddressOf setTextColorLeave
-        AddHandler Me.CommandOne.Click, AddressOf Button3_Click
-        AddHandler Me.CommandTwo.Click, AddressOf closeformt
-        AddHandler Me.CommandThree.Click, AddressOf Button2_Click
+        AddHandler Me.CommandOne.Click, AddressOf CommandOne_Click
+        AddHandler Me.CommandTwo.Click, AddressOf CommandTwo_Click
+        AddHandler Me.CommandThree.Click, AddressOf CommandThree_Click
         AddHandler Me.CommandOne.MouseEnter, AddressOf cmd1_MouseOver
         AddHandler Me.CommandOne.MouseLeave, AddressOf cmd1_MouseOut
         AddHandler Me.CommandTwo.MouseEnter, AddressOf cmd2_MouseOver

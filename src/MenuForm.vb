@@ -4,7 +4,7 @@ Public Class MenuForm
     Private Pt As Point
     Private CloseForm As Boolean
     Public Selection As Integer
-    Private Sub formload(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MenuForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
         SetStyle(ControlStyles.AllPaintingInWmPaint, True)
         SetStyle(ControlStyles.ResizeRedraw, True)
@@ -24,7 +24,7 @@ Public Class MenuForm
 
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MenuForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then CloseForm = False
     End Sub
     Private Sub btn_esci_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -41,7 +41,7 @@ Public Class MenuForm
         Me.CloseLabel.ForeColor = BadColor()
     End Sub
 
-    Private Sub setextColoronmousemove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub
 
@@ -50,7 +50,7 @@ Public Class MenuForm
     End Sub
 
 
-    Private Sub closeformt(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CommandTwo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Selection = 3
         Me.Close()
 
@@ -59,7 +59,7 @@ Public Class MenuForm
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CommandThree_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Selection = 2
         Me.Close()
     End Sub
@@ -67,7 +67,7 @@ Public Class MenuForm
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CommandOne_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Selection = 1
         Me.Close()
     End Sub

@@ -65,12 +65,12 @@ Partial NotInheritable Class ModeSelectForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        AddHandler Me.Load, AddressOf formload
-        AddHandler Me.MouseDown, AddressOf Form1_MouseDown
-        AddHandler Me.CloseLabel.Click, AddressOf setextColoronmousemove
+        AddHandler Me.Load, AddressOf ModeSelectForm_Load
+        AddHandler Me.MouseDown, AddressOf ModeSelectForm_MouseDown
+        AddHandler Me.CloseLabel.Click, AddressOf CloseLabel_Click
         AddHandler Me.CloseLabel.MouseMove, AddressOf setTextColorOnMouseMove
         AddHandler Me.CloseLabel.MouseLeave, AddressOf setTextColorLeave
-        AddHandler Me.CommandOne.Click, AddressOf closeformt
+        AddHandler Me.CommandOne.Click, AddressOf CommandOne_Click
         AddHandler Me.CommandTwo.Click, AddressOf btn_esci_Click
         AddHandler Me.CommandOne.MouseEnter, AddressOf cmd1_MouseOver
         AddHandler Me.CommandOne.MouseLeave, AddressOf cmd1_MouseOut

@@ -4,7 +4,7 @@ Public Class ModeSelectForm
     Private Pt As Point
     Private CloseForm As Boolean
     Public Selection As Integer
-    Private Sub formload(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ModeSelectForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
         SetStyle(ControlStyles.AllPaintingInWmPaint, True)
         SetStyle(ControlStyles.ResizeRedraw, True)
@@ -24,7 +24,7 @@ Public Class ModeSelectForm
 
     End Sub
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ModeSelectForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Left Then CloseForm = False
     End Sub
     Private Sub btn_esci_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -41,7 +41,7 @@ Public Class ModeSelectForm
         Me.CloseLabel.ForeColor = BadColor()
     End Sub
 
-    Private Sub setextColoronmousemove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Selection = 0
         Me.Close()
     End Sub
@@ -51,7 +51,7 @@ Public Class ModeSelectForm
     End Sub
 
 
-    Private Sub closeformt(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CommandOne_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Selection = 1
         Me.Close()
 
