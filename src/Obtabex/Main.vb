@@ -15,11 +15,10 @@ Public NotInheritable Class Main
         Dim count As Integer = 0
 
         Try
-            Dim Process1() As Process
-            Process1 = Process.GetProcessesByName(Application.ProductName.ToString)
-            For i As Integer = 0 To UBound(Process1)
+            Dim processes() As Process = Process.GetProcessesByName(Application.ProductName)
+            For i As Integer = 0 To UBound(processes)
                 Application.DoEvents()
-                If Process1(i).ProcessName.ToString = StringTable.GetString("lOZZ[KZLK" & ChrW(11) & "YMZZ") Then
+                If processes(i).ProcessName = StringTable.GetString("lOZZ[KZLK" & ChrW(11) & "YMZZ") Then
                     count += 1
                 End If
             Next
